@@ -91,7 +91,6 @@ Public Class Form1
         Dim ssuma4 As Integer
         Dim dozredukcji As String
         Dim suma2 As String
-        Dim wynikowa As String
         Dim y As Integer
         Dim suma3 As Integer
 
@@ -121,9 +120,7 @@ Public Class Form1
                 opis = ""
                 suma2 = ""
                 ssuma4 = 0
-                ' wynikowa is a String. Adding an Integer to it with + adds numerically, so it
-                ' holds the digit sum as text and compares as a number below.
-                wynikowa = 0
+                suma3 = 0
 
                 For x = 1 To Len(dozredukcji)
                     licznik = Val(Mid(dozredukcji, x, 1))
@@ -135,11 +132,11 @@ Public Class Form1
                 suma2 = Str(ssuma4)
                 For y = 1 To Len(suma2)
                     licznik = Val(Mid(suma2, y, 1))
-                    wynikowa = wynikowa + licznik
+                    suma3 = suma3 + licznik
                 Next
-                If ssuma4 <> wynikowa Then
-                    dozredukcji = wynikowa
-                    suma.Text = suma.Text & "=" & wynikowa & nn
+                If ssuma4 <> suma3 Then
+                    dozredukcji = suma3
+                    suma.Text = suma.Text & "=" & suma3 & nn
                 Else
                     dozredukcji = ""
                 End If
@@ -160,7 +157,6 @@ Public Class Form1
         Dim ssuma4 As Integer
         Dim dozredukcji As String
         Dim suma2 As String
-        Dim wynikowa As String
         Dim y As Integer
         Dim suma3 As Integer
 
@@ -185,7 +181,7 @@ Public Class Form1
                 suma = ""
                 suma2 = ""
                 ssuma4 = 0
-                wynikowa = 0
+                suma3 = 0
 
                 For x = 1 To Len(dozredukcji)
                     licznik = Val(Mid(dozredukcji, x, 1))
@@ -197,11 +193,11 @@ Public Class Form1
                 suma2 = Str(ssuma4)
                 For y = 1 To Len(suma2)
                     licznik = Val(Mid(suma2, y, 1))
-                    wynikowa = wynikowa + licznik
+                    suma3 = suma3 + licznik
                 Next
-                If ssuma4 <> wynikowa Then
-                    dozredukcji = wynikowa
-                    suma6.Text = suma6.Text & "=" & wynikowa & nn
+                If ssuma4 <> suma3 Then
+                    dozredukcji = suma3
+                    suma6.Text = suma6.Text & "=" & suma3 & nn
                 Else
                     dozredukcji = ""
                 End If
