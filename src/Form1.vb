@@ -88,9 +88,9 @@ Public Class Form1
         Dim opis As String = ""
         Dim litera As String
         Dim nn As String = vbNewLine
-        Dim ssuma4 As Integer
+        Dim suma2 As Integer
         Dim dozredukcji As String
-        Dim suma2 As String
+        Dim wynikowa As String
         Dim y As Integer
         Dim suma3 As Integer
 
@@ -105,36 +105,36 @@ Public Class Form1
             ' A character whose value is still 10 or more is left out of both the sum and the
             ' listing.
             If licznik < 10 Then
-                ssuma4 = ssuma4 + licznik
+                suma2 = suma2 + licznik
                 opis = opis & litera & " =" & Str(licznik) & nn
             End If
         Next
-        suma.Text = opis & "----------" & nn & " = " & ssuma4 & nn
+        suma.Text = opis & "----------" & nn & " = " & suma2 & nn
 
 
-        dozredukcji = CStr(ssuma4)
+        dozredukcji = CStr(suma2)
         ' A one-digit total is shown with no reduction lines.
         If Len(dozredukcji) < 2 Then
         Else
             Do
                 opis = ""
-                suma2 = ""
-                ssuma4 = 0
+                wynikowa = ""
+                suma2 = 0
                 suma3 = 0
 
                 For x = 1 To Len(dozredukcji)
                     licznik = Val(Mid(dozredukcji, x, 1))
                     opis = opis & licznik & "+"
-                    ssuma4 = ssuma4 + licznik
+                    suma2 = suma2 + licznik
                 Next
                 opis = opis.Substring(0, Len(opis) - 1)
-                suma.Text = suma.Text & opis & "=" & ssuma4
-                suma2 = Str(ssuma4)
-                For y = 1 To Len(suma2)
-                    licznik = Val(Mid(suma2, y, 1))
+                suma.Text = suma.Text & opis & "=" & suma2
+                wynikowa = Str(suma2)
+                For y = 1 To Len(wynikowa)
+                    licznik = Val(Mid(wynikowa, y, 1))
                     suma3 = suma3 + licznik
                 Next
-                If ssuma4 <> suma3 Then
+                If suma2 <> suma3 Then
                     dozredukcji = suma3
                     suma.Text = suma.Text & "=" & suma3 & nn
                 Else
@@ -154,9 +154,9 @@ Public Class Form1
         Dim suma As String = ""
         Dim litera As String
         Dim nn As String = vbNewLine
-        Dim ssuma4 As Integer
+        Dim suma2 As Integer
         Dim dozredukcji As String
-        Dim suma2 As String
+        Dim wynikowa As String
         Dim y As Integer
         Dim suma3 As Integer
 
@@ -168,34 +168,34 @@ Public Class Form1
             ' Characters outside A..Z count as 0 but still appear in the listing.
             If licznik > 26 Then licznik = 0
             ' Example: KISSINGER is 11+9+19+19+9+14+7+5+18=111, and times 6 gives 666.
-            ssuma4 = ssuma4 + (licznik * 6)
+            suma2 = suma2 + (licznik * 6)
             suma = suma & litera & " = " & Str(licznik) & "x6 = " & licznik * 6 & nn
         Next
-        suma6.Text = suma & "----------" & nn & "= " & ssuma4 & nn
+        suma6.Text = suma & "----------" & nn & "= " & suma2 & nn
 
         ' Only totals of two or more digits are reduced; 666 then shows 6+6+6=18=9.
-        dozredukcji = CStr(ssuma4)
+        dozredukcji = CStr(suma2)
         If Len(dozredukcji) < 2 Then
         Else
             Do
                 suma = ""
-                suma2 = ""
-                ssuma4 = 0
+                wynikowa = ""
+                suma2 = 0
                 suma3 = 0
 
                 For x = 1 To Len(dozredukcji)
                     licznik = Val(Mid(dozredukcji, x, 1))
                     suma = suma & licznik & "+"
-                    ssuma4 = ssuma4 + licznik
+                    suma2 = suma2 + licznik
                 Next
                 suma = suma.Substring(0, Len(suma) - 1)
-                suma6.Text = suma6.Text & suma & "=" & ssuma4
-                suma2 = Str(ssuma4)
-                For y = 1 To Len(suma2)
-                    licznik = Val(Mid(suma2, y, 1))
+                suma6.Text = suma6.Text & suma & "=" & suma2
+                wynikowa = Str(suma2)
+                For y = 1 To Len(wynikowa)
+                    licznik = Val(Mid(wynikowa, y, 1))
                     suma3 = suma3 + licznik
                 Next
-                If ssuma4 <> suma3 Then
+                If suma2 <> suma3 Then
                     dozredukcji = suma3
                     suma6.Text = suma6.Text & "=" & suma3 & nn
                 Else
